@@ -113,7 +113,7 @@ Module Module_SaveLoad
         Dim TabN As Integer = Math.Max(0, 22 - Name.Length)
         Return Name & "=" & StrDup(TabN, " ") & Value
     End Function
-    Private Function Val_Double(ByVal l As String) As Double
+    Friend Function Val_Double(ByVal l As String) As Double
         ' Val accepts only "." as decimal separator, so a comma written under another culture is
         ' converted first. "1,5" gives 1.5, and text that is not a number gives 0.
         Return Val(l.Replace(",", "."))
