@@ -396,8 +396,9 @@ Module Module_SaveLoad
     '------------------------------------------------------------------------------
     Friend Sub File_Kill(ByVal filename As String)
         If My.Computer.FileSystem.FileExists(filename) Then
-            ' Errors may show a dialog. The file skips the Recycle Bin.
-            My.Computer.FileSystem.DeleteFile(filename, FileIO.UIOption.OnlyErrorDialogs, _
+            ' Errors may show a dialog. The file skips the Recycle Bin. FileIO.FileSystem is called
+            ' directly: under Mono, My.Computer.FileSystem.DeleteFile deletes a directory instead.
+            FileIO.FileSystem.DeleteFile(filename, FileIO.UIOption.OnlyErrorDialogs, _
         FileIO.RecycleOption.DeletePermanently)
         End If
     End Sub
