@@ -152,7 +152,7 @@ Module Module_SaveLoad
     Friend Sub SaveConfigurationAs()
         Dim D As New SaveFileDialog
         D.DefaultExt = ".txt"
-        D.Filter = "Configuration file (*.txt)|*txt"
+        D.Filter = "Configuration file (*.txt)|*.txt"
         D.FileName = AssemblyName() & "_INI_" & DateTime.Now.ToString("yyyy_MM_dd_HH_mm_ss")
         If D.ShowDialog = DialogResult.OK Then
             Save_INI(D.FileName)
@@ -163,7 +163,7 @@ Module Module_SaveLoad
     '------------------------------------------------------------------------------
     Friend Sub LoadConfiguration()
         Dim D As New OpenFileDialog
-        D.Filter = "Configuration file (*.txt)|*txt"
+        D.Filter = "Configuration file (*.txt)|*.txt"
         If D.ShowDialog = DialogResult.OK Then
             Load_INI(D.FileName)
         End If
@@ -411,7 +411,7 @@ Module Module_SaveLoad
         Dim img As Image = GetImage(cnt)
         Dim Dialog As New SaveFileDialog
         ' FilterIndex counts from 1: 1 is PNG, 2 is JPEG, as read when calling SaveImage.
-        Dialog.Filter = "Portable network graphics (*.png)|*png|JPEG image (*.jpg)|*.jpg"
+        Dialog.Filter = "Portable network graphics (*.png)|*.png|JPEG image (*.jpg)|*.jpg"
         Dialog.FileName = Prefix & DateTime.Now.ToString("yyyy_MM_dd_HH_mm_ss")
         If Dialog.ShowDialog() = DialogResult.OK Then SaveImage(img, Dialog.FileName, If(Dialog.FilterIndex = 2, "jpg", "png"), 100)
     End Sub

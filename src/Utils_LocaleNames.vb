@@ -17,7 +17,12 @@ Module Utils_LocaleNames
                 If IsToolTip Then Form1.ToolTip1.SetToolTip(c, l) Else c.Text = l
             Next
             For Each Strip As ToolStrip In New ToolStrip() {Form1.MenuStrip1, Form1.ToolStrip1}
-                For Each Item As ToolStripItem In Strip.Items.Find(Name, True)
+                For Each Item As ToolStripItem In Strip.Items.Find(Name, False)
+                    Item.Text = l
+                Next
+            Next
+            For Each Menu As ToolStripMenuItem In Form1.MenuStrip1.Items
+                For Each Item As ToolStripItem In Menu.DropDownItems.Find(Name, True)
                     Item.Text = l
                 Next
             Next

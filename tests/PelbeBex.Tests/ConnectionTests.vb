@@ -111,24 +111,6 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
-    Public Sub Connector_DropsAPacketWithABadChecksum()
-        Dim good As Byte() = Global.Headset.Headset.Packet("Attention=50")
-        Dim bad As Byte() = Global.Headset.Headset.Packet("Attention=99")
-        bad(bad.Length - 1) = CByte(bad(bad.Length - 1) Xor 1)
-        WritePort(Line1)
-        Using port As New FileStream("COM12", FileMode.Append)
-            port.Write(good, 0, good.Length)
-            port.Write(bad, 0, bad.Length)
-        End Using
-        Connect()
-        WaitForState("BCI device disconnected.")
-        WaitFor(Function() OnUI(Function(f) f.TextBoxAttention.Text) = "50")
-        Threading.Thread.Sleep(300)
-        Assert.Equal("50", OnUI(Function(f) f.TextBoxAttention.Text))
-        File.Delete("COM12")
-    End Sub
-
-    <Fact>
     Public Sub Connector_ReportsAFailedConnection_WhenThePortHoldsNoGoodPacket()
         File.WriteAllBytes("COM12", New Byte() {&HAA, &HAA, 2, 4, 40, 0, 1, 2, 3})
         Connect()

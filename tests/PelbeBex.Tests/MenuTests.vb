@@ -3,6 +3,7 @@ Public Class MenuTests
     Public Sub LanguageMenu_ChangesTheTextsAtOnce_HighlightsTheChoice_AndKeepsIt()
         OnUI(Sub(f) f.Menu_Language_Deutsch.PerformClick())
         Assert.Equal("Datei", OnUI(Function(f) f.Menu_File.Text))
+        Assert.Equal("Beenden", OnUI(Function(f) f.Menu_File_Exit.Text))
         Assert.Equal("Rohwert", OnUI(Function(f) f.Label_Raw.Text))
         Assert.Equal("Verbindung starten", OnUI(Function(f) f.Button_StartConnection.Text))
         Assert.Equal("multipliziert die empfangenen Daten", OnUI(Function(f) f.ToolTip1.GetToolTip(f.Label_Gain)))
@@ -15,6 +16,7 @@ Public Class MenuTests
 
         OnUI(Sub(f) f.Menu_Language_English.PerformClick())
         Assert.Equal("File", OnUI(Function(f) f.Menu_File.Text))
+        Assert.Equal("Exit", OnUI(Function(f) f.Menu_File_Exit.Text))
         Assert.Equal("Raw", OnUI(Function(f) f.Label_Raw.Text))
     End Sub
 
