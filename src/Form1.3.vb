@@ -59,12 +59,14 @@ Partial Public Class Form1
         Dim rect As New Rectangle(0, 0, MenuStrip1.Width, MenuStrip1.Height)
         Dim br As New Drawing2D.LinearGradientBrush(rect, Color.FromArgb(230, 230, 230), Color.FromArgb(200, 200, 200), Drawing2D.LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(br, rect)
+        br.Dispose()
     End Sub
 
     Private Sub ToolStrip1_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles ToolStrip1.Paint
         Dim rect As New Rectangle(0, 0, ToolStrip1.Width, ToolStrip1.Height)
         Dim br As New Drawing2D.LinearGradientBrush(rect, Color.White, Color.FromArgb(200, 200, 200), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br, rect)
+        br.Dispose()
     End Sub
 
 

@@ -588,7 +588,7 @@ Partial Public Class Form1
             focVal = (attVal + medVal) / 2
 
             ' Compute Ouput with offsettext and gaintext
-            value = TextBoxFocusOffset.NumericValue + ((attentionValue / TextBoxAttentionGain.NumericValue) + (meditationValue / TextBoxMeditationGain.NumericValue)) * (TextBoxFocusGain.NumericValue / 2)
+            value = TextBoxFocusOffset.NumericValue + (focVal * TextBoxFocusGain.NumericValue)
 
             ' limit output to 1000
             If (value > 1000) Then
@@ -603,15 +603,7 @@ Partial Public Class Form1
             ' Compute Value Out and output it
             focusValue = value
             ' Focus is computed and written on every parsed row, even rows without Attention or
-            ' Meditation keys, so it reuses the last stored values. The slot value does not use
-            ' focVal. It divides each clamped output by its gain to get an input back, sums the
-            ' two, and scales the sum by half the focus gain. For example, with attention offset 0
-            ' and gain 2, att 40 gives 80. With meditation offset 0 and gain 1, med 60 gives 60.
-            ' Then 80/2 + 60/1 = 100, and a focus gain of 4 with offset 0 gives 100 * 2 = 200,
-            ' while focVal shows 50. Clamping or a nonzero offset on attention or meditation makes
-            ' the recovered inputs differ from attVal and medVal. A zero attention or meditation
-            ' gain gives an infinite quotient, which clamps to 1000. If that output is also 0, the
-            ' 0/0 gives NaN, which neither clamp catches.
+            ' Meditation keys, so it reuses the last stored values.
             Slots.WriteSlot(FocusSlot, focusValue)
 
             ' Import Data EEG
@@ -844,6 +836,7 @@ Partial Public Class Form1
                 Dim brush As New LinearGradientBrush(bounds, Color.Gold, Color.FromArgb(250, 250, 250), LinearGradientMode.Vertical)
                 e.Graphics.FillRectangle(brush, bounds)
                 e.Graphics.DrawRectangle(Pens.Orange, bounds)
+                brush.Dispose()
             Else
                 MyBase.OnRenderButtonBackground(e)
             End If

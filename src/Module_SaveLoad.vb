@@ -252,9 +252,10 @@ Module Module_SaveLoad
             sw.WriteLine("")
 
         Catch
+            MsgBox("Configuration save error", MsgBoxStyle.Exclamation)
         End Try
-        ' Close has its own Try because sw is still Nothing if CreateText failed. Write errors are
-        ' dropped silently and may leave a partial file.
+        ' Close has its own Try because sw is still Nothing if CreateText failed. Errors on Close
+        ' are dropped.
         Try
             sw.Close()
         Catch
@@ -363,8 +364,8 @@ Module Module_SaveLoad
                 ImageCodec = ImageCodecInfo.GetImageEncoders()
                 'get encoder from Quality collection
                 jgpEncoder = System.Drawing.Imaging.Encoder.Quality
-                'create encoder parameter with 100 Quality
-                myEncoderParameter = New EncoderParameter(jgpEncoder, 100)
+                'create encoder parameter with the given Quality
+                myEncoderParameter = New EncoderParameter(jgpEncoder, Quality)
                 myEncoderParameters.Param(0) = myEncoderParameter
                 img.Save(filename, ImageCodec(1), myEncoderParameters)
 
@@ -414,6 +415,7 @@ Module Module_SaveLoad
         Dialog.Filter = "Portable network graphics (*.png)|*.png|JPEG image (*.jpg)|*.jpg"
         Dialog.FileName = Prefix & DateTime.Now.ToString("yyyy_MM_dd_HH_mm_ss")
         If Dialog.ShowDialog() = DialogResult.OK Then SaveImage(img, Dialog.FileName, If(Dialog.FilterIndex = 2, "jpg", "png"), 100)
+        img.Dispose()
     End Sub
 
     Friend Function GetImage(ByVal cnt As Control) As Bitmap

@@ -38,7 +38,7 @@ Public Class ConnectionTests
         OnUI(Sub(f)
                  f.TextBoxRawGain.NumericValue = 1 : f.TextBoxRawOffset.Text = "500"
                  f.TextBoxSignalGain.NumericValue = 1 : f.TextBoxSignalOffset.Text = "0"
-                 f.TextBoxAttentionGain.NumericValue = 2 : f.TextBoxAttentionOffset.Text = "0"
+                 f.TextBoxAttentionGain.NumericValue = 2 : f.TextBoxAttentionOffset.Text = "100"
                  f.TextBoxMeditationGain.NumericValue = 1 : f.TextBoxMeditationOffset.Text = "0"
                  f.TextBoxFocusGain.NumericValue = 4 : f.TextBoxFocusOffset.Text = "0"
                  f.TextBoxDeltaGain.NumericValue = 0.01 : f.TextBoxAlpha1Gain.NumericValue = 0.01 : f.TextBoxGamma2Gain.NumericValue = 0.01
@@ -51,9 +51,9 @@ Public Class ConnectionTests
                  Assert.Equal("-35", f.TextBoxraw.Text)
                  Assert.Equal(465, f.ProgressBarRaw.Value)
                  Assert.Equal("26", f.TextBoxSignalOut.Text)
-                 Assert.Equal("80", f.TextBoxAttentionOut.Text)
+                 Assert.Equal("180", f.TextBoxAttentionOut.Text)
                  Assert.Equal("60", f.TextBoxMeditationOut.Text)
-                 ' Focus: (80 / 2 + 60 / 1) * 4 / 2, and the mean of attention and meditation shown.
+                 ' Focus: the mean of attention and meditation, 50, times 4; the attention offset is not in it.
                  Assert.Equal("50", f.TextBoxFocus.Text)
                  Assert.Equal("200", f.TextBoxFocusOut.Text)
                  Assert.Equal(200, f.ProgressBarFocus.Value)
