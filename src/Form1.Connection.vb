@@ -3,30 +3,6 @@ Imports System.Drawing.Drawing2D
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-
-    '--------------------------------------------------------------------------------
-    ' Pribevel SLOTS
-    '--------------------------------------------------------------------------------
-
-#Region " SLOTS "
-    'String for description of the connection status
-
-    'Variable that check if the device is connected
-
-    'Raw variables
-
-    'EEG variables
-
-    'SLOT Out variables
-
-    'variables for slot
-
-#End Region
-
-#End Region
-
-
     '''''''''''''''''''''''''*************   SLOTS   *************'''''''''''''''''''''''''''''' '''''''''''''''''''''''''''''''''
 
 #Region "SLOTS"
