@@ -305,7 +305,7 @@ Partial Public Class Form1
         Dim n As Integer
         ' Writes 0 to slot indices 0 through 999 inclusive. Slots configured outside that range
         ' are not cleared.
-        For n = 0 To 999
+        For n = 0 To Slots.SlotCount - 1
 
             'Initialize slots
             Slots.WriteSlot(n, 0)

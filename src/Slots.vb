@@ -5,7 +5,7 @@
 ''' shared between processes.
 ''' </summary>
 Module Slots
-    Private Const SlotCount As Integer = 1000
+    Friend Const SlotCount As Integer = 1000
     Private View As IO.MemoryMappedFiles.MemoryMappedViewAccessor
 
     ''' <summary>
