@@ -98,7 +98,7 @@ Partial Public Class Form1
         AddHandler device.Device.DataReceived, AddressOf OnDataReceived
 
         'Show connection in TextBoxState if the connection is completed
-        stateString = "BCI device connected on " + device.Device.PortName.ToString()
+        stateString = "BCI device connected on " + device.Device.PortName
 
         ' Timer2 reads this on its next tick to reset slots and display and to swap the buttons.
         flagConnected = True
@@ -436,11 +436,10 @@ Partial Public Class Form1
 
     End Sub
 
-    ' Event Handler that import data from Minwave headset
+    ' Event Handler that import data from MindWave headset
     Private Sub OnDataReceived(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' Recuperations device, data
-        Dim device As NeuroSky.ThinkGear.Device = sender
+        ' Recuperations data
         Dim data As NeuroSky.ThinkGear.Device.DataEventArgs = e
 
         'parser data from the dataesivd by the headset

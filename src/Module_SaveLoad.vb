@@ -143,8 +143,7 @@ Module Module_SaveLoad
     '  Default Name
     '------------------------------------------------------------------------------
     Private Function AssemblyName() As String
-        Dim A As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly
-        Return A.GetName.Name
+        Return Reflection.Assembly.GetExecutingAssembly.GetName.Name
     End Function
     '------------------------------------------------------------------------------
     '  Save Configurations As
@@ -355,19 +354,12 @@ Module Module_SaveLoad
             ' The old file is removed before saving, so a failed save leaves no file at that name.
             File_Kill(filename)
             If extension = "jpg" Then
-                Dim ImageCodec() As ImageCodecInfo ' receives the image encoders
-                Dim jgpEncoder As Imaging.Encoder ' receive the Quality            
                 ' encoder parameter for image quality 
-                Dim myEncoderParameter As EncoderParameter
                 Dim myEncoderParameters As New EncoderParameters(1)
-                ' get image codec 
-                ImageCodec = ImageCodecInfo.GetImageEncoders()
-                'get encoder from Quality collection
-                jgpEncoder = System.Drawing.Imaging.Encoder.Quality
                 'create encoder parameter with the given Quality
-                myEncoderParameter = New EncoderParameter(jgpEncoder, Quality)
-                myEncoderParameters.Param(0) = myEncoderParameter
-                img.Save(filename, ImageCodec(1), myEncoderParameters)
+                myEncoderParameters.Param(0) = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, Quality)
+                ' the image encoders: 1 is JPEG
+                img.Save(filename, ImageCodecInfo.GetImageEncoders()(1), myEncoderParameters)
 
             Else
                 img.Save(filename, ImageFormatFromFileExtension(extension))
@@ -419,13 +411,10 @@ Module Module_SaveLoad
     End Sub
 
     Friend Function GetImage(ByVal cnt As Control) As Bitmap
-        Dim bm As Bitmap
-        Dim sz As Size = cnt.Size
         ' create bitmap with cnt size
-        bm = New Bitmap(sz.Width, sz.Height)
-        Dim r As Rectangle = New Rectangle(0, 0, sz.Width, sz.Height)
+        Dim bm As New Bitmap(cnt.Width, cnt.Height)
         ' draw cnt on the bm
-        cnt.DrawToBitmap(bm, r)
+        cnt.DrawToBitmap(bm, New Rectangle(0, 0, cnt.Width, cnt.Height))
         Return bm
     End Function
 
